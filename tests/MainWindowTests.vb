@@ -1,17 +1,4 @@
 Public Class MainWindowTests
-    ' The window that My.Application opens as its main form.
-    Friend Shared Function Main() As Form1
-        Main = Global.Morse_Code_Translator.My.MyProject.Forms.Form1
-        Main.Show()
-    End Function
-
-    ' Runs f and returns the form of type T that it opened.
-    Friend Shared Function Opened(Of T As Form)(ByVal f As Action) As T
-        f()
-        Opened = Application.OpenForms.OfType(Of T)().Last()
-        Opened.Close()
-    End Function
-
     <Fact>
     Public Sub StartOpensForm1ThroughMyApplication()
         Dim Opens As Boolean

@@ -1,0 +1,32 @@
+' Helpers that drive the program as a user does.
+Module Ui
+    ' The window that My.Application opens as its main form, shown as the user sees it.
+    Function Main() As Form1
+        Main = Global.Morse_Code_Translator.My.MyProject.Forms.Form1
+        Main.Show()
+    End Function
+
+    ' Runs Click and returns the window of type T that it opened.
+    Function Opened(Of T As Form)(ByVal Click As Action) As T
+        Click()
+        Opened = Application.OpenForms.OfType(Of T)().Last()
+    End Function
+
+    ' Once the next modal window (a MsgBox or a file dialog) opens, types Typed into its first
+    ' text box, when given, and clicks the button whose text is Button.
+    Sub Answer(ByVal Button As String, Optional ByVal Typed As String = Nothing)
+        Dim Wait As New Timer With {.Interval = 100, .Enabled = True}
+        AddHandler Wait.Tick, Sub()
+                                  Dim Dialog = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal)
+                                  If Dialog Is Nothing Then Exit Sub
+                                  Wait.Stop()
+                                  Dim All = Controls(Dialog).ToList()
+                                  If Typed IsNot Nothing Then All.First(Function(c) TypeOf c Is TextBox OrElse TypeOf c Is ComboBox).Text = Typed
+                                  All.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = Button).PerformClick()
+                              End Sub
+    End Sub
+
+    Private Function Controls(ByVal Parent As Control) As IEnumerable(Of Control)
+        Return Parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Controls(c)))
+    End Function
+End Module
