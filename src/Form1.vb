@@ -269,9 +269,8 @@ Public Class Form1
     Private Sub TranslateNow()
         Dim Compiled, MorseLetter, Letter As String
         Letter = txtInput.Text
-        ' Loop Until runs the body at least once, so an empty input still passes "" to MorseCode.
-        ' It falls to Case Else and the output is the replacement text plus a space.
-        Do
+        ' The test comes first, as in MorseToText, so an empty input gives an empty output.
+        Do Until Letter = ""
             Letter = UCase(Letter)
             ' Left and Mid walk the text one character at a time; the Mid call drops the character
             ' just taken.
@@ -281,10 +280,13 @@ Public Class Form1
             Letter = Mid(Letter, 2)
             ' pass Output code, MorseLetter To Compiler() Sub
             Compiler(MorseLetter, Compiled)
-        Loop Until Letter = ""
+        Loop
         ' Output is written before the copy and clear options run, so the clipboard receives the
         ' new code.
         txtOutput.Text = (Compiled)
+        AfterConversion()
+    End Sub
+    Private Sub AfterConversion()
         If chkCopyCode.Checked = True Then
             txtOutput.SelectAll()
             txtOutput.Copy()
@@ -340,10 +342,10 @@ Public Class Form1
         SaveDialog.Title = "Save"
         SaveDialog.ShowDialog(Me)
         Try
-            ' AppendText adds to the end of an existing file rather than replacing it, and creates
-            ' the file if it is absent. On Cancel the empty file name makes it throw, and the
+            ' CreateText replaces an existing file, whose replacement the dialog has confirmed, and
+            ' creates it if it is absent. On Cancel the empty file name makes it throw, and the
             ' Catch returns without saving.
-            SaveLetter = System.IO.File.AppendText(SaveDialog.FileName)
+            SaveLetter = System.IO.File.CreateText(SaveDialog.FileName)
             SaveLetter.Write(txtOutput.Text)
             SaveLetter.Flush()
             SaveLetter.Close()
@@ -644,9 +646,9 @@ Public Class Form1
             MorseToText(MorseInBetween, Letter)
             Text += Letter
         End While
-        ' Empty input skips the loop and writes Nothing, which clears the output. The
-        ' after-conversion copy and clear options are not applied in this direction.
+        ' Empty input skips the loop and writes Nothing, which clears the output.
         txtOutput.Text = Text
+        AfterConversion()
     End Sub
     Private Sub radMorseText_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radMorseText.CheckedChanged
         If radMorseText.Checked = True Then

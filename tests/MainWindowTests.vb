@@ -1,4 +1,6 @@
 Public Class MainWindowTests
+    Inherits WindowTest
+
     <Fact>
     Public Sub StartOpensForm1ThroughMyApplication()
         Dim Opens As Boolean

@@ -1,4 +1,6 @@
 Public Class PlayerTests
+    Inherits WindowTest
+
     Private Shared Function LastSound(ByVal Player As Form4) As Byte()
         Dim Sound As New System.IO.MemoryStream
         Player.mediaSoundPlayer.Stream.Position = 0

@@ -1,3 +1,10 @@
+' Each test starts from a new main window, as the program opens it.
+Public MustInherit Class WindowTest
+    Protected Sub New()
+        Global.Morse_Code_Translator.My.MyProject.Forms.Form1 = Nothing
+    End Sub
+End Class
+
 ' Helpers that drive the program as a user does.
 Module Ui
     ' The window that My.Application opens as its main form, shown as the user sees it.
@@ -12,17 +19,18 @@ Module Ui
         Opened = Application.OpenForms.OfType(Of T)().Last()
     End Function
 
-    ' Once the next modal window (a MsgBox or a file dialog) opens, types Typed into its first
-    ' text box, when given, and clicks the button whose text is Button.
+    ' Once a modal window (a MsgBox or a file dialog) shows a button whose text is Button, types
+    ' Typed into its file name box, when given, and clicks that button.
     Sub Answer(ByVal Button As String, Optional ByVal Typed As String = Nothing)
         Dim Wait As New Timer With {.Interval = 100, .Enabled = True}
         AddHandler Wait.Tick, Sub()
                                   Dim Dialog = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal)
                                   If Dialog Is Nothing Then Exit Sub
+                                  Dim Target = Controls(Dialog).OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = Button)
+                                  If Target Is Nothing Then Exit Sub
                                   Wait.Stop()
-                                  Dim All = Controls(Dialog).ToList()
-                                  If Typed IsNot Nothing Then All.First(Function(c) TypeOf c Is TextBox OrElse TypeOf c Is ComboBox).Text = Typed
-                                  All.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = Button).PerformClick()
+                                  If Typed IsNot Nothing Then Controls(Dialog).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = Typed
+                                  Target.PerformClick()
                               End Sub
     End Sub
 
