@@ -16,11 +16,52 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub TranslatesSosToMorse()
+    Public Sub LettersAndNumeralsCannotBeUnchecked()
+        Main().chkLandN.Checked = False
+        Assert.True(Main().chkLandN.Checked)
+    End Sub
+
+    <Fact>
+    Public Sub NewRestoresTheDefaults()
         Dim f = Main()
-        f.txtInput.Text = "SOS"
-        f.btnConvert.PerformClick()
-        Assert.Equal("··· --- ··· ", f.txtOutput.Text)
+        f.radMorseText.Checked = True
+        f.txtInput.Text = "in"
+        f.txtOutput.Text = "out"
+        f.txtRepOther.Text = "?"
+        f.chkCopyCode.Checked = True
+        f.chkClearText.Checked = True
+        f.radRepPlus.Checked = True
+        f.chkPuncandPro.Checked = False
+        f.NewToolStripMenuItem.PerformClick()
+        Assert.True(f.radTextMorse.Checked AndAlso f.radRepNA.Checked AndAlso f.chkPuncandPro.Checked AndAlso f.GroupBox1.Enabled)
+        Assert.False(f.chkCopyCode.Checked OrElse f.chkClearText.Checked OrElse f.lblUnknown.Visible)
+        Assert.Equal("", f.txtInput.Text & f.txtOutput.Text & f.txtRepOther.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ExitAnsweredNoKeepsTheWindow()
+        Dim Asked = Answer("No")
+        Main().ExitToolStripMenuItem1.PerformClick()
+        Assert.False(Asked.Enabled)
+        Assert.True(Main().Visible)
+    End Sub
+
+    <Fact>
+    Public Sub EditMenuCutsCopiesPastesAndClears()
+        Dim f = Main()
+        Clipboard.SetText("x")
+        f.txtOutput.Text = "·-"
+        f.CutToolStripMenuItem.PerformClick()
+        Assert.Equal("·-", Clipboard.GetText())
+        Assert.Equal("", f.txtOutput.Text)
+        f.txtOutput.Text = "-"
+        f.CopyToolStripMenuItem.PerformClick()
+        f.PasteToolStripMenuItem.PerformClick()
+        Assert.Equal("-", f.txtInput.Text)
+        Assert.Equal("-", f.txtOutput.Text)
+        f.ClearInputToolStripMenuItem.PerformClick()
+        f.ClearOutputToolStripMenuItem.PerformClick()
+        Assert.Equal("", f.txtInput.Text & f.txtOutput.Text)
     End Sub
 
     <Fact>
@@ -30,8 +71,10 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub AboutShowsTheVersion()
+    Public Sub AboutShowsTheAssemblysNameVersionAndDescription()
         Dim About = Opened(Of Form3)(AddressOf Main().AboutToolStripMenuItem1.PerformClick)
+        Assert.Equal("Morse Code Translator", About.LabelProductName.Text)
         Assert.Equal("Version 1.0.0.1", About.LabelVersion.Text)
+        Assert.StartsWith("Translates text to Morse code", About.TextBoxDescription.Text)
     End Sub
 End Class

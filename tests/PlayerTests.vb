@@ -1,17 +1,11 @@
 Public Class PlayerTests
     Inherits WindowTest
 
-    Private Shared Function LastSound(ByVal Player As Form4) As Byte()
-        Dim Sound As New System.IO.MemoryStream
-        Player.mediaSoundPlayer.Stream.Position = 0
-        Player.mediaSoundPlayer.Stream.CopyTo(Sound)
-        Return Sound.ToArray()
-    End Function
-
-    Private Shared Function Bytes(ByVal Resource As System.IO.Stream) As Byte()
-        Dim Sound As New System.IO.MemoryStream
-        Resource.CopyTo(Sound)
-        Return Sound.ToArray()
+    Private Shared Function Bytes(ByVal Sound As System.IO.Stream) As Byte()
+        Dim Copy As New System.IO.MemoryStream
+        Sound.Position = 0
+        Sound.CopyTo(Copy)
+        Return Copy.ToArray()
     End Function
 
     <Fact>
@@ -22,10 +16,11 @@ Public Class PlayerTests
         Player.radOutput.Checked = True
         Answer("Yes")
         Player.btnPlay.PerformClick()
-        Assert.Equal(Bytes(Global.Morse_Code_Translator.My.Resources.dah), LastSound(Player))
+        Assert.Equal(Bytes(Global.Morse_Code_Translator.My.Resources.dah), Bytes(Player.mediaSoundPlayer.Stream))
+        Player = Opened(Of Form4)(AddressOf Main().CustomizeToolStripMenuItem.PerformClick)
         Player.radInput.Checked = True
         Answer("Yes")
         Player.btnPlay.PerformClick()
-        Assert.Equal(Bytes(Global.Morse_Code_Translator.My.Resources.dih), LastSound(Player))
+        Assert.Equal(Bytes(Global.Morse_Code_Translator.My.Resources.dih), Bytes(Player.mediaSoundPlayer.Stream))
     End Sub
 End Class

@@ -20,8 +20,9 @@ Module Ui
     End Function
 
     ' Once a modal window (a MsgBox or a file dialog) shows a button whose text is Button, types
-    ' Typed into its file name box, when given, and clicks that button.
-    Sub Answer(ByVal Button As String, Optional ByVal Typed As String = Nothing)
+    ' Typed into its file name box, when given, and clicks that button. The timer it returns is
+    ' stopped once it has answered.
+    Function Answer(ByVal Button As String, Optional ByVal Typed As String = Nothing) As Timer
         Dim Wait As New Timer With {.Interval = 100, .Enabled = True}
         AddHandler Wait.Tick, Sub()
                                   Dim Dialog = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal)
@@ -32,7 +33,8 @@ Module Ui
                                   If Typed IsNot Nothing Then Controls(Dialog).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = Typed
                                   Target.PerformClick()
                               End Sub
-    End Sub
+        Return Wait
+    End Function
 
     Private Function Controls(ByVal Parent As Control) As IEnumerable(Of Control)
         Return Parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Controls(c)))
