@@ -160,7 +160,7 @@ Public Class Form1
                 Exit Function
             Case "&"
                 If chkPuncandPro.Checked = True Then
-                    MorseCode = "· ···"
+                    MorseCode = "·-···"
                 Else
                     MorseCode = NoCharacter()
                 End If
@@ -202,7 +202,7 @@ Public Class Form1
                 Exit Function
             Case "_"
                 If chkPuncandPro.Checked = True Then
-                    MorseCode = "··-- ·-"
+                    MorseCode = "··--·-"
                 Else
                     MorseCode = NoCharacter()
                 End If
@@ -392,7 +392,7 @@ Public Class Form1
     End Sub
     Private Sub ExitToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem1.Click
         ' After a Yes, End terminates the application at once.
-        If MsgBox("Exit Morse Code Converter", MsgBoxStyle.Critical + MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Exit") = MsgBoxResult.Yes Then
+        If MsgBox("Exit Morse Code Converter", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Exit") = MsgBoxResult.Yes Then
             End
         End If
     End Sub
@@ -499,7 +499,7 @@ Public Class Form1
                 'Others'
             Case "/"
                 Letter = " " : Exit Sub
-            Case vbCr
+            Case vbCr, vbCrLf
                 Letter = vbCrLf : Exit Sub
             Case vbLf
                 Exit Sub
@@ -559,6 +559,13 @@ Public Class Form1
                     Letter = NoCharacter()
                 End If
                 Exit Sub
+            Case "·-···"
+                If chkPuncandPro.Checked = True Then
+                    Letter = "&"
+                Else
+                    Letter = NoCharacter()
+                End If
+                Exit Sub
             Case "---···"
                 If chkPuncandPro.Checked = True Then
                     Letter = ":"
@@ -590,6 +597,13 @@ Public Class Form1
             Case "-····-"
                 If chkPuncandPro.Checked = True Then
                     Letter = "-"
+                Else
+                    Letter = NoCharacter()
+                End If
+                Exit Sub
+            Case "··--·-"
+                If chkPuncandPro.Checked = True Then
+                    Letter = "_"
                 Else
                     Letter = NoCharacter()
                 End If

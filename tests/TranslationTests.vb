@@ -59,6 +59,13 @@ Public Class TranslationTests
     End Sub
 
     <Fact>
+    Public Sub AmpersandAndUnderscoreComeBackFromMorse()
+        Dim Code = Translate("A&_")
+        Main().radMorseText.Checked = True
+        Assert.Equal("A&_", Translate(Code))
+    End Sub
+
+    <Fact>
     Public Sub UnknownMorseGivesNothing()
         Main().radMorseText.Checked = True
         Assert.Equal("EE", Translate("· ·-·-·-·- · "))
