@@ -207,7 +207,7 @@ Public Class Form1
                     MorseCode = NoCharacter()
                 End If
                 Exit Function
-            Case Chr(34)
+            Case ControlChars.Quote
                 If chkPuncandPro.Checked = True Then
                     MorseCode = "·-··-·"
                 Else
@@ -610,7 +610,7 @@ Public Class Form1
                 Exit Sub
             Case "·-··-·"
                 If chkPuncandPro.Checked = True Then
-                    Letter = Chr(34)
+                    Letter = ControlChars.Quote
                 Else
                     Letter = NoCharacter()
                 End If
