@@ -32,7 +32,7 @@ Public Class Form5
                 strInput = Mid(strInput, 2)
                 If n = "·" OrElse n = "." Then
                     b = "·"
-                ElseIf n = "-" OrElse n = "-" OrElse n = "_" Then
+                ElseIf n = "-" OrElse n = "_" Then
                     b = "-"
                 ElseIf n = " " Then
                     b = " "
@@ -74,8 +74,7 @@ Public Class Form5
 
         Form1.txtInput.Text = finished
 
-        ' 64 shows the information icon.
-        MsgBox("Morse Code Convertion completed, the resulting Morse is in the Input Box of the Main Windows", 64, "Conversion Complete")
+        MsgBox("Morse Code Convertion completed, the resulting Morse is in the Input Box of the Main Windows", MsgBoxStyle.Information, "Conversion Complete")
     End Sub
 
     Private Sub btnPaste_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPaste.Click
